@@ -1,0 +1,64 @@
+Public Class vahed_archive
+
+  Private Sub dell_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+    Dim num As Integer = Cyvoro.anbar.Rows(AnbarBindingSource.Position)(0)
+    Dim name As String = Cyvoro.anbar.Rows(AnbarBindingSource.Position)(1)
+    If MsgBox("آیا مطمئن هستید میخواهید گروه انتخاب شده را حذف نمایید؟", MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
+      AnbarTableAdapter.DeleteQuery(num)
+      AnbarTableAdapter.Fill(Cyvoro.anbar)
+    End If
+  End Sub
+
+  Private Sub vahed_archive_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+
+    Select Case e.KeyCode
+      ' KeyPreview is on, so these keys act even while the text box has focus: 113 F2, 115 F4, 38
+      ' Up, 13 Enter, 40 Down, 27 Escape.
+      Case 113
+        Button1_Click(sender, e)
+      Case 115
+        dell_Button_Click(sender, e)
+      Case 38
+        AnbarBindingSource.Position -= 1
+      Case 13
+        Button2_Click(sender, e)
+      Case 40
+        AnbarBindingSource.Position += 1
+      Case 27
+        Me.Close()
+    End Select
+  End Sub
+
+  Private Sub vahed_archive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Try
+      AnbarTableAdapter.Fill(Cyvoro.anbar)
+      vahed_box.Focus()
+    Catch ex As Exception
+    End Try
+
+  End Sub
+
+  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Try
+      If vahed_box.Text = "" Then
+        MsgBox("لطفا نام گروه را وارد نمایید")
+      Else
+        ' The next code is the highest existing code plus one, so codes 1, 2, 5 give 6; codes
+        ' freed by deletion are not reused.
+        Dim num As Integer = AnbarTableAdapter.max_num()
+        AnbarTableAdapter.InsertQuery(num + 1, vahed_box.Text)
+        ' ClearBeforeFill is set, so refilling replaces the rows instead of appending duplicates.
+        AnbarTableAdapter.Fill(Cyvoro.anbar)
+        vahed_box.ResetText()
+      End If
+    Catch ex As Exception
+
+    End Try
+
+  End Sub
+
+  Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Me.DialogResult = System.Windows.Forms.DialogResult.OK
+    Me.Close()
+  End Sub
+End Class
