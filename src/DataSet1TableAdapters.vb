@@ -42,16 +42,7 @@ Namespace DataSet1TableAdapters
     Public Class anbarTableAdapter
         Inherits Global.System.ComponentModel.Component
 
-        Private _clearBeforeFill As Boolean
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set(ByVal value As Boolean)
-                Me._clearBeforeFill = value
-            End Set
-        End Property
+        Public Property ClearBeforeFill As Boolean
 
         Public Function Fill(ByVal dataTable As DataSet1.anbarDataTable) As Integer
             If Me.ClearBeforeFill Then
@@ -82,16 +73,7 @@ Namespace DataSet1TableAdapters
     Public Class moshtariTableAdapter
         Inherits Global.System.ComponentModel.Component
 
-        Private _clearBeforeFill As Boolean
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set(ByVal value As Boolean)
-                Me._clearBeforeFill = value
-            End Set
-        End Property
+        Public Property ClearBeforeFill As Boolean
 
         ''' <summary>The highest customer number; no value when there is no customer.</summary>
         Public Function max_num() As Nullable(Of Integer)

@@ -15,6 +15,7 @@ Public MustInherit Class ProgramTest
     Protected ReadOnly Messages As New List(Of String)
     Private ReadOnly Replies As New Queue(Of DialogResult)
     Private ReadOnly DialogSteps As New Queue(Of Action(Of zaltatra.vahed_archive))
+    Private DialogLeftOpen As Boolean
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
     Public Sub New()
@@ -36,6 +37,7 @@ Public MustInherit Class ProgramTest
         Answerer.Start()
         button.PerformClick()
         Answerer.Stop()
+        Assert.False(DialogLeftOpen, "The group dialog was still open after its last step.")
     End Sub
 
     Protected Sub InDialog(ByVal ParamArray steps() As Action(Of zaltatra.vahed_archive))
@@ -48,6 +50,7 @@ Public MustInherit Class ProgramTest
         Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
         If TypeOf top Is zaltatra.vahed_archive Then
             If DialogSteps.Count = 0 Then
+                DialogLeftOpen = True
                 top.Close()
             Else
                 top.BeginInvoke(DialogSteps.Dequeue(), top)
@@ -63,9 +66,9 @@ Public MustInherit Class ProgramTest
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {New KeyEventArgs(key)})
     End Sub
 
-    Protected Shared Sub Paste(ByVal button As Button, ByVal ParamArray lines() As String)
+    Protected Sub Paste(ByVal button As Button, ByVal ParamArray lines() As String)
         Clipboard.SetText(String.Join(vbCrLf, lines))
-        button.PerformClick()
+        Click(button)
     End Sub
 
     ''' <summary>The grid's rows: number, name, family name, mobile, group code and group name.</summary>
