@@ -3,30 +3,21 @@ Public Class DatabaseTests
 
     Private Const Customers As String = "SELECT num, name, family, mobile, group_code, group_name FROM moshtari"
 
-    Private Function StartWithGroup() As zaltatra.conertor
-        Sql(MainFile, "INSERT INTO anbar (num, name) VALUES (?, ?)", 3, "Work")
-        Dim form = Start()
-        form.ComboBox1.SelectedIndex = 0
-        Return form
-    End Function
-
     <Fact>
     Public Sub SaveBacksUpFirstThenInsertsEveryGridRowAndReportsTheCount()
-        Dim form = StartWithGroup()
-        Paste(form.Button1, "Ali", "Sara")
-        Paste(form.Button2, "Ahmadi", "Karimi")
-        Paste(form.Button3, "09121111111", "09122222222")
+        Dim form = StartWithGroups()
+        PasteTwoCustomers(form)
 
         Click(form.Button9)
 
-        Assert.Equal({"1|Ali|Ahmadi|09121111111|3|Work", "2|Sara|Karimi|09122222222|3|Work"}, Sql(MainFile, Customers))
+        Assert.Equal({"1|Ali|Ahmadi|09121111111|2|Work", "2|Sara|Karimi|09122222222|2|Work"}, Sql(MainFile, Customers))
         Assert.Empty(Sql(BackupFile, Customers))
         Assert.Equal("کاربر گرامی: تعداد شماره های ذخیره شده برابر است با: 2", Messages.Last())
     End Sub
 
     <Fact>
     Public Sub SaveStopsAtANumberAlreadyStoredAndKeepsTheRowsBeforeIt()
-        Dim form = StartWithGroup()
+        Dim form = StartWithGroups()
         Paste(form.Button1, "Ali", "Sara", "Reza")
         Sql(MainFile, "INSERT INTO moshtari (num, name) VALUES (?, ?)", 2, "Stored")
 
@@ -39,11 +30,11 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub BackupCopiesTheDatabaseFile()
-        Dim form = StartWithGroup()
+        Dim form = StartWithGroups()
 
         Click(form.Button12)
 
-        Assert.Equal({"3|Work"}, Sql(BackupFile, "SELECT num, name FROM anbar"))
+        Assert.Equal({"1|Friends", "2|Work"}, Sql(BackupFile, "SELECT num, name FROM anbar"))
         Assert.Equal({"کاربر گرامی: پشتیبانگیری با موفقیت انجام شد"}, Messages)
     End Sub
 

@@ -1,20 +1,11 @@
 Public Class GridTests
     Inherits ProgramTest
 
-    Private Function StartWithGroups() As zaltatra.conertor
-        Sql(MainFile, "INSERT INTO anbar (num, name) VALUES (?, ?), (?, ?)", 1, "Friends", 2, "Work")
-        Dim form = Start()
-        form.ComboBox1.SelectedIndex = 1
-        Return form
-    End Function
-
     <Fact>
     Public Sub PastedNamesFamiliesAndMobilesFillNumberedRowsOfTheChosenGroup()
         Dim form = StartWithGroups()
 
-        Paste(form.Button1, "Ali", "Sara")
-        Paste(form.Button2, "Ahmadi", "Karimi")
-        Paste(form.Button3, "09121111111", "09122222222")
+        PasteTwoCustomers(form)
 
         Assert.Equal({"1|Ali|Ahmadi|09121111111|2|Work", "2|Sara|Karimi|09122222222|2|Work"}, Grid(form))
         Assert.Equal("2", form.Label5.Text)
@@ -23,12 +14,10 @@ Public Class GridTests
     <Fact>
     Public Sub ColumnsAreBlankedRowsDeletedAndTheGridCleared()
         Dim form = StartWithGroups()
-        Paste(form.Button1, "Ali", "Sara")
-        Paste(form.Button2, "Ahmadi", "Karimi")
-        Paste(form.Button3, "0912", "0935")
+        PasteTwoCustomers(form)
 
         Click(form.Button4)
-        Assert.Equal({"1||Ahmadi|0912|2|Work", "2||Karimi|0935|2|Work"}, Grid(form))
+        Assert.Equal({"1||Ahmadi|09121111111|2|Work", "2||Karimi|09122222222|2|Work"}, Grid(form))
         Click(form.Button5)
         Click(form.Button6)
         Assert.Equal({"1||||2|Work", "2||||2|Work"}, Grid(form))

@@ -29,6 +29,14 @@ Public MustInherit Class ProgramTest
         Return zaltatra.My.MyProject.Forms.conertor
     End Function
 
+    ''' <summary>Shows the main window over the groups 1 Friends and 2 Work, with Work chosen.</summary>
+    Protected Function StartWithGroups() As zaltatra.conertor
+        Sql(MainFile, "INSERT INTO anbar (num, name) VALUES (?, ?), (?, ?)", 1, "Friends", 2, "Work")
+        Dim form = Start()
+        form.ComboBox1.SelectedIndex = 1
+        Return form
+    End Function
+
     ''' <summary>Clicks the button; message boxes get the replies in turn (then OK), the group dialog the steps queued with InDialog.</summary>
     Protected Sub Click(ByVal button As Button, ByVal ParamArray replies() As DialogResult)
         For Each reply As DialogResult In replies
@@ -69,6 +77,13 @@ Public MustInherit Class ProgramTest
     Protected Sub Paste(ByVal button As Button, ByVal ParamArray lines() As String)
         Clipboard.SetText(String.Join(vbCrLf, lines))
         Click(button)
+    End Sub
+
+    ''' <summary>Pastes the names, family names and mobiles of Ali Ahmadi and Sara Karimi.</summary>
+    Protected Sub PasteTwoCustomers(ByVal form As zaltatra.conertor)
+        Paste(form.Button1, "Ali", "Sara")
+        Paste(form.Button2, "Ahmadi", "Karimi")
+        Paste(form.Button3, "09121111111", "09122222222")
     End Sub
 
     ''' <summary>The grid's rows: number, name, family name, mobile, group code and group name.</summary>
