@@ -1,8 +1,9 @@
 Public Class vahed_archive
 
   Private Sub dell_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-    Dim num As Integer = Cyvoro.anbar.Rows(AnbarBindingSource.Position)(0)
-    Dim name As String = Cyvoro.anbar.Rows(AnbarBindingSource.Position)(1)
+    If AnbarBindingSource.Current Is Nothing Then Exit Sub
+    Dim num As Integer = AnbarBindingSource.Current(0)
+    Dim name As String = AnbarBindingSource.Current(1)
     If MsgBox("آیا مطمئن هستید میخواهید گروه انتخاب شده را حذف نمایید؟", MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
       AnbarTableAdapter.DeleteQuery(num)
       AnbarTableAdapter.Fill(Cyvoro.anbar)
@@ -34,6 +35,7 @@ Public Class vahed_archive
       AnbarTableAdapter.Fill(Cyvoro.anbar)
       vahed_box.Focus()
     Catch ex As Exception
+      MsgBox("کاربر گرامی: بروز خطا" & ex.ToString, MsgBoxStyle.Information, "")
     End Try
 
   End Sub
@@ -52,7 +54,7 @@ Public Class vahed_archive
         vahed_box.ResetText()
       End If
     Catch ex As Exception
-
+      MsgBox("کاربر گرامی: بروز خطا" & ex.ToString, MsgBoxStyle.Information, "")
     End Try
 
   End Sub

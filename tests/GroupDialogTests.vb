@@ -55,4 +55,37 @@ Public Class GroupDialogTests
         Assert.Equal({"1|A", "5|B", "6|C"}, Sql(MainFile, "SELECT num, name FROM anbar"))
     End Sub
 
+    <Fact>
+    Public Sub DeleteIgnoresAnEmptyListAndTakesTheSelectedGroupOfASortedList()
+        Dim form = Start()
+        InDialog(Sub(dialog) Press(dialog, Keys.F4),
+                 Add("A", Sub(dialog) Press(dialog, Keys.F2)),
+                 Add("B", Sub(dialog) Press(dialog, Keys.F2)),
+                 Add("C", Sub(dialog) Press(dialog, Keys.F2)),
+                 Sub(dialog) dialog.DataGridView2.Sort(dialog.NameDataGridViewTextBoxColumn, System.ComponentModel.ListSortDirection.Descending),
+                 Sub(dialog) dialog.AnbarBindingSource.Position = 0,
+                 Sub(dialog) Press(dialog, Keys.F4),
+                 Sub(dialog) Press(dialog, Keys.Escape))
+
+        Click(form.Button7, DialogResult.Yes)
+
+        Assert.Single(Messages)
+        Assert.Equal({"1|A", "2|B"}, Sql(MainFile, "SELECT num, name FROM anbar"))
+    End Sub
+
+    <Fact>
+    Public Sub AddingWhileTheDatabaseFileIsAwayReportsTheError()
+        Dim form = Start()
+        Dim away As String = MainFile & ".away"
+        InDialog(Sub(dialog) IO.File.Move(MainFile, away),
+                 Add("Work", Sub(dialog) Press(dialog, Keys.F2)),
+                 Sub(dialog) IO.File.Copy(away, MainFile, True),
+                 Sub(dialog) Press(dialog, Keys.Escape))
+
+        Click(form.Button7)
+
+        Assert.StartsWith("کاربر گرامی: بروز خطا", Assert.Single(Messages))
+        Assert.Empty(Sql(MainFile, "SELECT num FROM anbar"))
+    End Sub
+
 End Class
