@@ -254,6 +254,8 @@ Public Class conertor
                     Application.DoEvents()
                     If Me.DataGridView1.Rows(i).Cells(0).Value IsNot DBNull.Value Then
                         tm(0) = Me.DataGridView1.Rows(i).Cells(0).Value
+                    Else
+                        tm(0) = ""
                     End If
                     If Me.DataGridView1.Rows(i).Cells(1).Value IsNot DBNull.Value Then
                         tm(1) = Me.DataGridView1.Rows(i).Cells(1).Value
@@ -263,12 +265,12 @@ Public Class conertor
                     If Me.DataGridView1.Rows(i).Cells(2).Value IsNot DBNull.Value Then
                         tm(2) = Me.DataGridView1.Rows(i).Cells(2).Value
                     Else
-                        tm(1) = ""
+                        tm(2) = ""
                     End If
                     If Me.DataGridView1.Rows(i).Cells(3).Value IsNot DBNull.Value Then
                         tm(3) = Me.DataGridView1.Rows(i).Cells(3).Value
                     Else
-                        tm(1) = ""
+                        tm(3) = ""
                     End If
                     ' A row counts as saved only when Insert reports affected rows. An exception
                     ' stops the remaining rows, while rows already inserted stay in the table.
