@@ -30,7 +30,7 @@ Partial Class vahed_archive
     Me.Button2 = New System.Windows.Forms.Button
     Me.OK_Button = New System.Windows.Forms.Button
     Me.DataGridView2 = New System.Windows.Forms.DataGridView
-    Me.Cyvoro = New zaltatra.DataSet1
+    Me.DataSet1 = New zaltatra.DataSet1
     Me.vahed_box = New System.Windows.Forms.TextBox
     Me.Button1 = New System.Windows.Forms.Button
     Me.AnbarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -40,7 +40,7 @@ Partial Class vahed_archive
     Label14 = New System.Windows.Forms.Label
     Me.TableLayoutPanel1.SuspendLayout()
     CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
-    CType(Me.Cyvoro, System.ComponentModel.ISupportInitialize).BeginInit()
+    CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
     CType(Me.AnbarBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.SuspendLayout()
     '
@@ -130,10 +130,10 @@ Partial Class vahed_archive
     Me.DataGridView2.TabIndex = 525
     Me.DataGridView2.TabStop = False
     '
-    'Cyvoro
+    'DataSet1
     '
-    Me.Cyvoro.DataSetName = "cyvoro"
-    Me.Cyvoro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+    Me.DataSet1.DataSetName = "DataSet1"
+    Me.DataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
     '
     'vahed_box
     '
@@ -159,7 +159,7 @@ Partial Class vahed_archive
     'AnbarBindingSource
     '
     Me.AnbarBindingSource.DataMember = "anbar"
-    Me.AnbarBindingSource.DataSource = Me.Cyvoro
+    Me.AnbarBindingSource.DataSource = Me.DataSet1
     '
     'AnbarTableAdapter
     '
@@ -205,7 +205,7 @@ Partial Class vahed_archive
     Me.Text = "تعریف نام گروه"
     Me.TableLayoutPanel1.ResumeLayout(False)
     CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
-    CType(Me.Cyvoro, System.ComponentModel.ISupportInitialize).EndInit()
+    CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me.AnbarBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
     Me.ResumeLayout(False)
     Me.PerformLayout()
@@ -216,7 +216,7 @@ Partial Class vahed_archive
   Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
   Friend WithEvents vahed_box As System.Windows.Forms.TextBox
   Friend WithEvents Button1 As System.Windows.Forms.Button
-  Friend WithEvents Cyvoro As zaltatra.DataSet1
+  Friend WithEvents DataSet1 As zaltatra.DataSet1
   Friend WithEvents VahedTableAdapter As zaltatra.DataSet1TableAdapters.anbarTableAdapter
   Friend WithEvents NumDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
   Friend WithEvents VahedDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -6,7 +6,7 @@ Public Class vahed_archive
     Dim name As String = AnbarBindingSource.Current(1)
     If MsgBox("آیا مطمئن هستید میخواهید گروه انتخاب شده را حذف نمایید؟", MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
       AnbarTableAdapter.DeleteQuery(num)
-      AnbarTableAdapter.Fill(Cyvoro.anbar)
+      AnbarTableAdapter.Fill(DataSet1.anbar)
     End If
   End Sub
 
@@ -32,7 +32,7 @@ Public Class vahed_archive
 
   Private Sub vahed_archive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Try
-      AnbarTableAdapter.Fill(Cyvoro.anbar)
+      AnbarTableAdapter.Fill(DataSet1.anbar)
       vahed_box.Focus()
     Catch ex As Exception
       MsgBox("کاربر گرامی: بروز خطا" & ex.ToString, MsgBoxStyle.Information, "")
@@ -50,7 +50,7 @@ Public Class vahed_archive
         Dim num As Integer = AnbarTableAdapter.max_num()
         AnbarTableAdapter.InsertQuery(num + 1, vahed_box.Text)
         ' ClearBeforeFill is set, so refilling replaces the rows instead of appending duplicates.
-        AnbarTableAdapter.Fill(Cyvoro.anbar)
+        AnbarTableAdapter.Fill(DataSet1.anbar)
         vahed_box.ResetText()
       End If
     Catch ex As Exception
