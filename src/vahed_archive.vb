@@ -13,19 +13,18 @@ Public Class vahed_archive
   Private Sub vahed_archive_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
     Select Case e.KeyCode
-      ' KeyPreview is on, so these keys act even while the text box has focus: 113 F2, 115 F4, 38
-      ' Up, 13 Enter, 40 Down, 27 Escape.
-      Case 113
+      ' KeyPreview is on, so these keys act even while the text box has focus.
+      Case Keys.F2
         Button1_Click(sender, e)
-      Case 115
+      Case Keys.F4
         dell_Button_Click(sender, e)
-      Case 38
+      Case Keys.Up
         AnbarBindingSource.Position -= 1
-      Case 13
+      Case Keys.Enter
         Button2_Click(sender, e)
-      Case 40
+      Case Keys.Down
         AnbarBindingSource.Position += 1
-      Case 27
+      Case Keys.Escape
         Me.Close()
     End Select
   End Sub
