@@ -28,7 +28,7 @@ Partial Class vahed_archive
     Dim Label14 As System.Windows.Forms.Label
     Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
     Me.Button2 = New System.Windows.Forms.Button
-    Me.OK_Button = New System.Windows.Forms.Button
+    Me.dell_Button = New System.Windows.Forms.Button
     Me.DataGridView2 = New System.Windows.Forms.DataGridView
     Me.DataSet1 = New zaltatra.DataSet1
     Me.vahed_box = New System.Windows.Forms.TextBox
@@ -61,7 +61,7 @@ Partial Class vahed_archive
     Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 62.12766!))
     Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 37.87234!))
     Me.TableLayoutPanel1.Controls.Add(Me.Button2, 0, 0)
-    Me.TableLayoutPanel1.Controls.Add(Me.OK_Button, 0, 0)
+    Me.TableLayoutPanel1.Controls.Add(Me.dell_Button, 0, 0)
     Me.TableLayoutPanel1.Location = New System.Drawing.Point(161, 301)
     Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
     Me.TableLayoutPanel1.RowCount = 1
@@ -80,16 +80,16 @@ Partial Class vahed_archive
     Me.Button2.TabStop = False
     Me.Button2.Text = "خروج Enter"
     '
-    'OK_Button
+    'dell_Button
     '
-    Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-    Me.OK_Button.Cursor = System.Windows.Forms.Cursors.Hand
-    Me.OK_Button.Location = New System.Drawing.Point(95, 3)
-    Me.OK_Button.Name = "OK_Button"
-    Me.OK_Button.Size = New System.Drawing.Size(136, 23)
-    Me.OK_Button.TabIndex = 0
-    Me.OK_Button.TabStop = False
-    Me.OK_Button.Text = "حذف گروه انتخاب شده F4"
+    Me.dell_Button.Anchor = System.Windows.Forms.AnchorStyles.None
+    Me.dell_Button.Cursor = System.Windows.Forms.Cursors.Hand
+    Me.dell_Button.Location = New System.Drawing.Point(95, 3)
+    Me.dell_Button.Name = "dell_Button"
+    Me.dell_Button.Size = New System.Drawing.Size(136, 23)
+    Me.dell_Button.TabIndex = 0
+    Me.dell_Button.TabStop = False
+    Me.dell_Button.Text = "حذف گروه انتخاب شده F4"
     '
     'DataGridView2
     '
@@ -212,7 +212,7 @@ Partial Class vahed_archive
 
   End Sub
   Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
-  Friend WithEvents OK_Button As System.Windows.Forms.Button
+  Friend WithEvents dell_Button As System.Windows.Forms.Button
   Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
   Friend WithEvents vahed_box As System.Windows.Forms.TextBox
   Friend WithEvents Button1 As System.Windows.Forms.Button

@@ -1,6 +1,6 @@
 Public Class vahed_archive
 
-  Private Sub dell_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+  Private Sub dell_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dell_Button.Click
     If AnbarBindingSource.Current Is Nothing Then Exit Sub
     Dim num As Integer = AnbarBindingSource.Current(0)
     Dim name As String = AnbarBindingSource.Current(1)

@@ -30,7 +30,7 @@ Public Class GroupDialogTests
                  Sub(dialog) Press(dialog, Keys.Up),
                  Sub(dialog) Press(dialog, Keys.F4),
                  Sub(dialog) dialog.AnbarBindingSource.Position = 0,
-                 Sub(dialog) dialog.OK_Button.PerformClick(),
+                 Sub(dialog) dialog.dell_Button.PerformClick(),
                  Sub(dialog) Press(dialog, Keys.Escape))
 
         Click(form.Button7, DialogResult.Yes, DialogResult.Yes)
