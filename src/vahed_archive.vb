@@ -3,7 +3,6 @@ Public Class vahed_archive
   Private Sub dell_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dell_Button.Click
     If AnbarBindingSource.Current Is Nothing Then Exit Sub
     Dim num As Integer = AnbarBindingSource.Current(0)
-    Dim name As String = AnbarBindingSource.Current(1)
     If MsgBox("آیا مطمئن هستید میخواهید گروه انتخاب شده را حذف نمایید؟", MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
       AnbarTableAdapter.DeleteQuery(num)
       AnbarTableAdapter.Fill(DataSet1.anbar)
