@@ -86,7 +86,7 @@ Public Class conertor
     ''' Flips Enabled. Callers invoke it once before and once after their work so the control ends
     ''' up in its original state.
     ''' </summary>
-    Public Sub tt(ByVal o As Control)
+    Public Sub ToggleEnabled(ByVal o As Control)
         If o.Enabled = True Then
             o.Enabled = False
         Else
@@ -100,7 +100,7 @@ Public Class conertor
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim tx As New TextBox
         Dim i As String
-        tt(sender)
+        ToggleEnabled(sender)
         Me.ListBox1.Items.Clear()
         tx.Clear()
         tx.Text = My.Computer.Clipboard.GetText()
@@ -111,14 +111,14 @@ Public Class conertor
         Next
         Me.Label7.Text = Me.ListBox1.Items.Count
         b1_Click(1)
-        tt(sender)
+        ToggleEnabled(sender)
     End Sub
 
    
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim tx As New TextBox
         Dim i As String
-        tt(sender)
+        ToggleEnabled(sender)
         Me.ListBox2.Items.Clear()
         tx.Clear()
         tx.Text = My.Computer.Clipboard.GetText()
@@ -127,13 +127,13 @@ Public Class conertor
         Next
         Me.Label8.Text = Me.ListBox2.Items.Count
         b1_Click(2)
-        tt(sender)
+        ToggleEnabled(sender)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim tx As New TextBox
         Dim i As String
-        tt(sender)
+        ToggleEnabled(sender)
         Me.ListBox3.Items.Clear()
         tx.Clear()
         tx.Text = My.Computer.Clipboard.GetText()
@@ -142,7 +142,7 @@ Public Class conertor
         Next
         Me.Label9.Text = Me.ListBox3.Items.Count
         b1_Click(3)
-        tt(sender)
+        ToggleEnabled(sender)
     End Sub
 
   
@@ -245,7 +245,7 @@ Public Class conertor
         ' Restoring therefore returns to the state just before the latest save or manual backup.
         saver()
         Me.Panel1.Show()
-        tt(Me)
+        ToggleEnabled(Me)
         Try
             If max_cnt > 0 Then
                 For i = 0 To max_cnt - 1
@@ -287,7 +287,7 @@ Public Class conertor
         ' The count is reported even after an error, so it shows how many rows were saved before
         ' the loop stopped.
         MsgBox("کاربر گرامی: تعداد شماره های ذخیره شده برابر است با: " & savedcount.ToString, MsgBoxStyle.Information, "")
-        tt(Me)
+        ToggleEnabled(Me)
         Me.Panel1.Hide()
     End Sub
 
