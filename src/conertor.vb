@@ -1,6 +1,6 @@
 Public Class conertor
 
-    Private Sub b1_Click(ByVal l As Integer)
+    Private Sub FillGridFromList(ByVal list As Integer)
         '1 for name
         '2 for family
         '3 for mobile
@@ -30,7 +30,7 @@ Public Class conertor
             End If
         Catch ex As Exception
         End Try
-        If l = 1 Then
+        If list = 1 Then
             Try
                 ' Numbering continues after the highest stored number, so a paste onto 120 stored
                 ' rows labels grid rows 121, 122, and so on. An empty table gives 0, so numbering
@@ -51,7 +51,7 @@ Public Class conertor
             End Try
 
         End If
-        If l = 2 Then
+        If list = 2 Then
             Try
                 mx = Me.MoshtariTableAdapter.max_num().GetValueOrDefault() + 1
                 For i = 0 To Me.ListBox2.Items.Count - 1
@@ -65,7 +65,7 @@ Public Class conertor
                 MsgBox("کاربر گرامی: بروز خطا" & Ex.ToString, MsgBoxStyle.Information, "")
             End Try
         End If
-        If l = 3 Then
+        If list = 3 Then
 
             Try
                 mx = Me.MoshtariTableAdapter.max_num().GetValueOrDefault() + 1
@@ -110,7 +110,7 @@ Public Class conertor
             Me.ListBox1.Items.Add(i)
         Next
         Me.Label7.Text = Me.ListBox1.Items.Count
-        b1_Click(1)
+        FillGridFromList(1)
         ToggleEnabled(sender)
     End Sub
 
@@ -126,7 +126,7 @@ Public Class conertor
             Me.ListBox2.Items.Add(i)
         Next
         Me.Label8.Text = Me.ListBox2.Items.Count
-        b1_Click(2)
+        FillGridFromList(2)
         ToggleEnabled(sender)
     End Sub
 
@@ -141,7 +141,7 @@ Public Class conertor
             Me.ListBox3.Items.Add(i)
         Next
         Me.Label9.Text = Me.ListBox3.Items.Count
-        b1_Click(3)
+        FillGridFromList(3)
         ToggleEnabled(sender)
     End Sub
 
